@@ -370,7 +370,7 @@ ReadFinished:
                 If avrConnectStatus = 1 Then GoTo Timer1TickExit
                 ' A nonzero purge result counts as a communication error and skips the status
                 ' display update.
-                If FT_Purge(ftHandle, FT_PURGE_RX Or FT_PURGE_TX) Then
+                If FT_Purge(ftHandle, FT_PURGE_.FT_PURGE_RX Or FT_PURGE_.FT_PURGE_TX) Then
                     comErr = 1
                     GoTo Timer1TickCheckErr
                 End If

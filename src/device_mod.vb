@@ -33,6 +33,29 @@ Module device_mod
         Next
     End Function
 
+    ''' <summary>
+    ''' Reads length bytes from address 0, ten at a time, as two hex characters a byte: the form
+    ''' that CollectCalibration builds and ShowCalibration reads. On an error comErr is 1.
+    ''' </summary>
+    Public Function ReadAllEep(ByVal length As Integer) As String
+        ReadAllEep = ""
+
+        AVR_SetAddress(0)
+        If (comErr = 1) Then
+            Exit Function
+        End If
+
+        Do While (ReadAllEep.Length < length * 2)
+            ReadAllEep = ReadAllEep + AVR_ReadEepromBlock()
+            If (comErr = 1) Then
+                Exit Function
+            End If
+            Form1.ProgressBar.Value = Math.Min(ReadAllEep.Length, length * 2) * 50 / length
+        Loop
+
+        ReadAllEep = ReadAllEep.Substring(0, length * 2)
+    End Function
+
     Public Function GetDeviceName(ByVal Device As UInt32) As String
         Select Case (Device)
             Case DEVICE_CODE
