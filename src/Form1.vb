@@ -419,14 +419,13 @@ Timer1TickExit:
             If avrConnectStatus = 1 Then
 
                 TextBoxAVRconnect.BackColor = Color.SkyBlue
-                ' Only this ident enables Read and Program. It matches the DN: header written by
-                ' Save.
-                If AvrDeviceVerTxt = "VELVOZO-MT10" Then
+                ' Only the supported product, DEVICE_NAME, enables Read and Program.
+                If AvrDeviceVerTxt = DEVICE_NAME Then
                     TextBoxAVRconnect.Text = AvrDeviceVerTxt
                     ButtonRead.Enabled = True
                     ButtonProgram.Enabled = True
                 End If
-                If AvrDeviceVerTxt <> "VELVOZO-MT10" Then
+                If AvrDeviceVerTxt <> DEVICE_NAME Then
                     TextBoxAVRconnect.Text = "not supported"
                     ButtonRead.Enabled = False
                     ButtonProgram.Enabled = False
