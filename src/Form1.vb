@@ -29,7 +29,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        initPageSetupDialog()
     End Sub
 
     Private Sub SaveToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem1.Click
@@ -481,7 +481,7 @@ Timer1TickCheckErr:
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles printDocument1.PrintPage
         ' The capture is stretched to fill the page inside the margins, and its aspect ratio is
         ' not kept.
-        e.Graphics.DrawImage(memoryImage, e.PageSettings.Margins.Left, e.PageSettings.Margins.Top, e.PageBounds.Width - e.PageSettings.Margins.Left - e.PageSettings.Margins.Right, e.PageBounds.Height - e.PageSettings.Margins.Top - e.PageSettings.Margins.Bottom)
+        e.Graphics.DrawImage(memoryImage, e.MarginBounds)
     End Sub
 
     Private Sub initPageSetupDialog()
@@ -502,7 +502,7 @@ Timer1TickCheckErr:
         End If
     End Sub
 
-    Private Sub PageSetupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PageSetupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageSetupToolStripMenuItem.Click
 
         pageSetupDialog1.PageSettings = New System.Drawing.Printing.PageSettings
         pageSetupDialog1.PageSettings.Landscape = True
@@ -511,7 +511,7 @@ Timer1TickCheckErr:
 
     End Sub
 
-    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
 
         ' The Misc tab is selected so the live status is what gets printed.
         TabControl.SelectedTab = Misc 'misc
