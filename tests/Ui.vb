@@ -33,22 +33,22 @@ Friend Module Ui
     ''' </summary>
     Public Sub Run(ByVal action As Action)
         Dim failure As ExceptionDispatchInfo = Nothing
-        Using done As New ManualResetEventSlim()
-            work.Add(Sub()
-                         Try
-                             action()
-                         Catch ex As Exception
-                             failure = ExceptionDispatchInfo.Capture(ex)
-                         Finally
-                             For Each poll In answers
-                                 poll.Dispose()
-                             Next
-                             answers.Clear()
-                             done.Set()
-                         End Try
-                     End Sub)
-            done.Wait()
-        End Using
+        Dim done As New ManualResetEventSlim()
+        work.Add(Sub()
+                     Try
+                         action()
+                     Catch ex As Exception
+                         failure = ExceptionDispatchInfo.Capture(ex)
+                     Finally
+                         For Each poll In answers
+                             poll.Dispose()
+                         Next
+                         answers.Clear()
+                         done.Set()
+                     End Try
+                 End Sub)
+        ' A dialog that no answer closes would hold the UI thread: the test fails instead.
+        If Not done.Wait(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("The UI thread is held, by a dialog nobody answered?")
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
