@@ -58,13 +58,14 @@ static void send(unsigned char b)
         queue[queued++] = b;
 }
 
-/* Sends n bytes from the unit file and, with sum set, the low byte of their sum. */
-static void send_block(int from, int n, int sum)
+/* Sends n bytes from base + offset, the offset wrapping at 256 as the address does, and, with sum
+ * set, the low byte of their sum. */
+static void send_block(int base, unsigned offset, int n, int sum)
 {
     unsigned total = 0;
     for (int i = 0; i < n; i++) {
-        send(unit[from + i]);
-        total += unit[from + i];
+        send(unit[base + ((offset + i) & 0xFF)]);
+        total += unit[base + ((offset + i) & 0xFF)];
     }
     if (sum)
         send(total & 0xFF);
@@ -75,18 +76,10 @@ static void command_byte(unsigned char b)
     load();
     switch (b) {
     case 'Q': case 'A': send(0x06); break;
-    case 'i': send_block(IDENT, 9, 1); break;
-    case 'u': send_block(USER, 10, 0); break;
+    case 'i': send_block(IDENT, 0, 9, 1); break;
+    case 'u': send_block(USER, 0, 10, 0); break;
     case 'd': send(unit[EEPROM + (address++ & 0xFF)]); break;
-    case 'b': {
-        unsigned total = 0;
-        for (int i = 0; i < 10; i++, address++) {
-            send(unit[EEPROM + (address & 0xFF)]);
-            total += unit[EEPROM + (address & 0xFF)];
-        }
-        send(total & 0xFF);
-        break;
-    }
+    case 'b': send_block(EEPROM, address, 10, 1); address += 10; break;
     case 'm': send(unit[RAM + (address & 0xFF)]); break;
     case 'a': case 'D': case 'M': case 'C': command = b; arguments = 0; break;
     default: break;  /* anything else gets no answer */
