@@ -231,8 +231,6 @@ Module AVRcommand_mod
                             checksum = checksum + rxData(i)
                         Next
 
-                        checksum = rxData(9)
-
                         If (rxData(9) = (checksum And &HFF)) Then
                             Exit Do ' break out of do loop, AVR responded OK
                         Else

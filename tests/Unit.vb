@@ -7,10 +7,14 @@ Imports System.IO
 Friend Class Unit
     Public Const RAM As Integer = 256
     Public Const IDENT As Integer = 512
+    Public Const NOISE As Integer = 531
 
     Public ReadOnly File As String = Path.Combine(Path.GetTempPath(), "unit-" & Guid.NewGuid().ToString("N"))
-    ''' <summary>EEPROM, RAM, the ident bytes and the ten 'u' bytes, as in the file.</summary>
-    Public ReadOnly Content(530) As Byte
+    ''' <summary>
+    ''' EEPROM, RAM, the ident bytes, the ten 'u' bytes and what the line adds to the ident's
+    ''' checksum, as in the file.
+    ''' </summary>
+    Public ReadOnly Content(531) As Byte
 
     ''' <summary>A unit with this device code, boot 1, software 00.250304, data 0100.</summary>
     Public Sub New(ByVal code As UInt16)

@@ -2,7 +2,7 @@ Imports System.Text
 
 Public Class UnitTests
     <Fact>
-    Public Sub ConnectIdentifiesTheUnitAndNoticesItLeave()
+    Public Sub ConnectIdentifiesTheUnitChecksItsIdentAndNoticesItLeave()
         Ui.Run(Sub()
                    Dim main = Ui.Main
                    Dim other As New Unit(207)
@@ -23,6 +23,11 @@ Public Class UnitTests
                    unit.Detach()
                    Ui.Raise(main, "Timer1_Tick")
                    Assert.Equal("connected", main.TextBoxFTconnect.Text)
+                   Assert.Equal("not connected", main.TextBoxAVRconnect.Text)
+                   Assert.False(main.ButtonRead.Enabled)
+
+                   unit.Content(Unit.NOISE) = 1
+                   unit.Attach()
                    Assert.Equal("not connected", main.TextBoxAVRconnect.Text)
                    Assert.False(main.ButtonRead.Enabled)
                End Sub)

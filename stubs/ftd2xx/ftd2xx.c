@@ -5,8 +5,9 @@
  *
  * The cable is present while the environment variable FTD2XX_UNIT is set. The unit is attached
  * (CTS high) while the file that FTD2XX_UNIT names exists. The file holds bytes 0-255 EEPROM,
- * 256-511 RAM, 512-520 the nine ident bytes, 521-530 the ten bytes that 'u' sends; a shorter file
- * reads as zero-filled. Writes ('D', 'M') go back to the file.
+ * 256-511 RAM, 512-520 the nine ident bytes, 521-530 the ten bytes that 'u' sends, 531 what a noisy
+ * line adds to the ident's checksum (0 for a clean line); a shorter file reads as zero-filled.
+ * Writes ('D', 'M') go back to the file.
  */
 #include <stdio.h>
 #include <stdlib.h>
@@ -14,7 +15,7 @@
 #include <unistd.h>
 
 enum { FT_OK = 0, FT_INVALID_HANDLE = 1, FT_DEVICE_NOT_FOUND = 2, FT_IO_ERROR = 4, FT_INVALID_ARGS = 16 };
-enum { EEPROM = 0, RAM = 256, IDENT = 512, USER = 521, UNIT_SIZE = 531 };
+enum { EEPROM = 0, RAM = 256, IDENT = 512, USER = 521, NOISE = 531, UNIT_SIZE = 532 };
 
 #define FT_LIST_NUMBER_ONLY 0x80000000u
 #define HANDLE 0x2D2
@@ -76,7 +77,7 @@ static void command_byte(unsigned char b)
     load();
     switch (b) {
     case 'Q': case 'A': send(0x06); break;
-    case 'i': send_block(IDENT, 0, 9, 1); break;
+    case 'i': send_block(IDENT, 0, 9, 1); queue[queued - 1] += unit[NOISE]; break;
     case 'u': send_block(USER, 0, 10, 0); break;
     case 'd': send(unit[EEPROM + (address++ & 0xFF)]); break;
     case 'b': send_block(EEPROM, address, 10, 1); address += 10; break;
