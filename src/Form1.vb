@@ -145,8 +145,8 @@ Partial Public Class Form1
         End Try
 
         ' The code is compared as a number, so "206" and "206.0" both match; text that isn't a
-        ' number throws here, outside the Try blocks.
-        If eepStr.Substring(i, j) <> 206 Then
+        ' number is incompatible too.
+        If Not IsNumeric(eepStr.Substring(i, j)) OrElse eepStr.Substring(i, j) <> 206 Then
             MsgBox("Incompatible data!", MsgBoxStyle.OkOnly, "Error!")
             Exit Sub
         End If

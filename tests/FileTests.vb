@@ -38,15 +38,16 @@ Public Class FileTests
     End Sub
 
     <Fact>
-    Public Sub OpenRefusesAFileWithAnotherOrNoDeviceCode()
-        Dim other = TempZee(), none = TempZee()
+    Public Sub OpenRefusesAFileWithAnotherUnreadableOrNoDeviceCode()
+        Dim other = TempZee(), unreadable = TempZee(), none = TempZee()
         File.WriteAllText(other, "DN:OTHER " & vbCrLf & "DC:207 " & vbCrLf & "D1:other product   " & vbCrLf & "ED:78787878787878787878787878787878780F0101")
+        File.WriteAllText(unreadable, "DN:SAME " & vbCrLf & "DC:abc " & vbCrLf & "D1:no number     " & vbCrLf & "ED:78787878787878787878787878787878780F0101")
         File.WriteAllText(none, "D1:no code at all   " & vbCrLf & "ED:78787878787878787878787878787878780F0101")
         Ui.Run(Sub()
                    Dim main = Ui.Main
                    main.LabelDescription.Text = "kept"
                    main.OpenPosition.Value = 1D
-                   For Each file In {other, none}
+                   For Each file In {other, unreadable, none}
                        Ui.AnswerFile("Open .zee File", file, "Open")
                        Dim said = Ui.AnswerMessage("Error!")
                        main.OpenToolStripMenuItem.PerformClick()
