@@ -112,7 +112,8 @@ Enum FT_STATUS As Integer
     FT_EEPROM_NOT_PRESENT = 14
     FT_EEPROM_NOT_PROGRAMMED = 15
     FT_INVALID_ARGS = 16
-    FT_OTHER_ERROR = 17
+    FT_NOT_SUPPORTED = 17
+    FT_OTHER_ERROR = 18
 End Enum
 '****************************************************************
 '** lngNumberOfDevices
