@@ -58,7 +58,7 @@ Module AVRcommand_mod
 
         ' Opens device index 0, the first device listed.
         FT_Open(0, ftHandle)
-        If (FT_SetBaudRate(ftHandle, 9600) <> 0) Then
+        If (FT_SetBaudRate(ftHandle, FT_BAUD.FT_BAUD_9600) <> 0) Then
             comErr = 1
         Else
             ' The link runs at 9600 baud, 8 data bits, 1 stop bit, even parity.

@@ -43,7 +43,7 @@ Partial Public Class Form1
 
         ' The number is stored as the text "206". Open accepts only files whose DC: field has this
         ' value.
-        descrb = 206
+        descrb = DEVICE_CODE
 
         eepStr = "DN:VELVOZO-MT10 " + vbCrLf
         ' The space after the code is required, because Open takes the code to end at the first
@@ -146,7 +146,7 @@ Partial Public Class Form1
 
         ' The code is compared as a number, so "206" and "206.0" both match; text that isn't a
         ' number is incompatible too.
-        If Not IsNumeric(eepStr.Substring(i, j)) OrElse eepStr.Substring(i, j) <> 206 Then
+        If Not IsNumeric(eepStr.Substring(i, j)) OrElse eepStr.Substring(i, j) <> DEVICE_CODE Then
             MsgBox("Incompatible data!", MsgBoxStyle.OkOnly, "Error!")
             Exit Sub
         End If
@@ -250,7 +250,7 @@ Partial Public Class Form1
 
         ' The calibration is applied only when a full read-back matches the written string
         ' exactly. Any difference marks the run as failed.
-        If eepStr = ReadAllEep(20) Then
+        If eepStr = ReadAllEep(LAST_AVR_ADDR) Then
             AVR_ApplyNewSettings()
         Else
             comErr = 1
@@ -300,7 +300,7 @@ ProgramDone:
         LabelRead.BackColor = Color.Khaki
         LabelRead.Text = "reading"
         Application.DoEvents()
-        eepromStr = ReadAllEep(20)
+        eepromStr = ReadAllEep(LAST_AVR_ADDR)
 
         If comErr = 1 Then GoTo DoneRead
         LabelRead.BackColor = Color.Gold
@@ -309,7 +309,7 @@ ProgramDone:
 
         ' The memory is read a second time, and the read counts as an error if the two passes
         ' differ.
-        If eepromStr <> ReadAllEep(20) Then comErr = 1
+        If eepromStr <> ReadAllEep(LAST_AVR_ADDR) Then comErr = 1
         If comErr = 1 Then GoTo DoneRead
 
         LabelDescription.Text = ReadDescriptionFromAvr()
