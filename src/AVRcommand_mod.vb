@@ -104,14 +104,14 @@ Module AVRcommand_mod
     End Sub
 
     Public Function AVR_GetCTS() As Long
-        Dim longM As Long
+        Dim modemStatus As Long
 
         ' Returns 0 when the status read fails, which looks the same as CTS low.
-        If (FT_GetModemStatus(ftHandle, longM) <> 0) Then
+        If (FT_GetModemStatus(ftHandle, modemStatus) <> 0) Then
             AVR_GetCTS = 0
         Else
             ' CTS is bit 4 (&H10) of the modem status, so for example &H10 gives 1.
-            AVR_GetCTS = (longM And &H10) >> 4
+            AVR_GetCTS = (modemStatus And &H10) >> 4
         End If
     End Function
 
@@ -190,7 +190,7 @@ Module AVRcommand_mod
     Public Sub AVR_ReadDeviceIdent()
         Dim tData(1) As Byte
         Dim cnt As Byte
-        Dim lng As UInt32
+        Dim modemStatus As UInt32
         Dim checksum As UInt32
 
         comErr = 0
@@ -217,13 +217,13 @@ Module AVRcommand_mod
             If (rxSize <> 10) Then
                 cnt = cnt + 1 ' No data available, resend command
             Else
-                If (FT_GetModemStatus(ftHandle, lng) <> 0) Then
+                If (FT_GetModemStatus(ftHandle, modemStatus) <> 0) Then
                     comErr = 1
                     Exit Sub
                 Else
                     ' Only a low status byte of 0 or &H10 (CTS alone) is accepted. Any other line
                     ' state counts as a failed try.
-                    If (((lng And &HFF) <> 0) And ((lng And &HFF) <> &H10)) Then
+                    If (((modemStatus And &HFF) <> 0) And ((modemStatus And &HFF) <> &H10)) Then
                         cnt = cnt + 1
                     Else
                         checksum = 0
@@ -236,7 +236,7 @@ Module AVRcommand_mod
                         Else
                             cnt = cnt + 1
                         End If ' End if(rxData(9) = (checksum and &hFF))
-                    End If ' End if (((Lng AND &HFF) = 0) AND ((lng and &hFF) != &H10)
+                    End If ' End if (((modemStatus AND &HFF) = 0) AND ((modemStatus and &hFF) != &H10)
                 End If ' End else D2XX FT_GetModemStatus success
             End If ' End else data received
         Loop
@@ -300,7 +300,7 @@ Module AVRcommand_mod
     ''' </summary>
     Public Function AVR_ReadEeprom() As Byte
         Dim tData(1) As Byte
-        Dim lng As UInt32
+        Dim modemStatus As UInt32
 
         comErr = 0
 
@@ -314,7 +314,7 @@ Module AVRcommand_mod
                 If (rxSize <> 1) Then
                     comErr = 1 ' easier to add another byte to read...
                 Else
-                    If (FT_GetModemStatus(ftHandle, lng) <> 0) Then
+                    If (FT_GetModemStatus(ftHandle, modemStatus) <> 0) Then
                         comErr = 1
                     Else
                         AVR_ReadEeprom = rxData(0)
@@ -391,7 +391,7 @@ Module AVRcommand_mod
 
     Public Function Avr_ReadData() As String
         Dim tData(1) As Byte
-        Dim lng As UInt32
+        Dim modemStatus As UInt32
         Dim cnt As Byte
 
         cnt = 0
@@ -410,7 +410,7 @@ Module AVRcommand_mod
                     If (rxSize <> 1) Then
                         comErr = 1
                     Else
-                        If (FT_GetModemStatus(ftHandle, lng) <> 0) Then
+                        If (FT_GetModemStatus(ftHandle, modemStatus) <> 0) Then
                             comErr = 1
                         Else
                             If (rxSize <> 1) Then

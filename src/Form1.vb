@@ -35,7 +35,7 @@ Partial Public Class Form1
     Private Sub SaveToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem1.Click
 
         Dim eepStr As String
-        Dim descrb As String
+        Dim deviceCode As String
 
         Dim StreamToWrite As StreamWriter
 
@@ -43,12 +43,12 @@ Partial Public Class Form1
 
         ' The number is stored as the text "206". Open accepts only files whose DC: field has this
         ' value.
-        descrb = DEVICE_CODE
+        deviceCode = DEVICE_CODE
 
         eepStr = "DN:VELVOZO-MT10 " + vbCrLf
         ' The space after the code is required, because Open takes the code to end at the first
         ' space.
-        eepStr = eepStr + "DC:" + descrb + " " + vbCrLf
+        eepStr = eepStr + "DC:" + deviceCode + " " + vbCrLf
         ' The description is padded to 16 characters because Open reads exactly 16 characters
         ' after "D1:". The padding is written back into the label.
         If LabelDescription.Text.Length < 16 Then
