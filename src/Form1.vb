@@ -228,7 +228,7 @@ Partial Public Class Form1
                 ' On a failed write, the address is sent again so the retry lands in the same
                 ' cell. err is cleared on every success, so the three-try limit applies to each
                 ' byte, not to the whole run.
-                AVR_SetAddress(addr + 0)
+                AVR_SetAddress(addr)
                 err += 1
                 If err = 3 Then
                     comErr = 1

@@ -87,10 +87,7 @@ Module device_mod
     End Sub
 
     Public Function CollectCalibration() As String
-        Dim TestString As String
-        Dim value As Integer
         Dim tempString As String
-        Dim length As Byte
 
         ' create a string with data from formular.
         CollectCalibration = ""
@@ -100,23 +97,20 @@ Module device_mod
         ' Short text is padded with spaces to 16 characters, so "AB" gets 14 spaces. Longer text
         ' is cut to its first 16.
         If (tempString.Length < &H10) Then
-            length = CByte(tempString.Length)
-            For i As Byte = length To &HF Step 1
+            For i As Byte = tempString.Length To &HF Step 1
                 tempString = tempString + " "
             Next
         End If
 
         For j As Byte = 0 To &HF Step 1
-            TestString = tempString.Substring(j, 1)
-            value = Asc(TestString)
-            CollectCalibration = CollectCalibration + ConvertDecToStr(CType(value, Int16))
+            CollectCalibration = CollectCalibration + ConvertDecToStr(Asc(tempString.Substring(j, 1)))
         Next j
 
         ' The append order must match the offsets read in ShowCalibration.
         CollectCalibration = CollectCalibration + ConvertDecToStr(Convert.ToInt16(Form1.OpenPosition.Value * 50))
         CollectCalibration = CollectCalibration + ConvertDecToStr(Convert.ToInt16(Form1.Deviation.Value * 50))
         ' A checked box converts to -1, and And 1 turns that into 1.
-        CollectCalibration = CollectCalibration + ConvertDecToStr(CType(CType(Form1.RpmDetection.Checked, Int16) And 1, Int16))
-        CollectCalibration = CollectCalibration + ConvertDecToStr(CType(CType(Form1.RecallExup.Checked, Int16) And 1, Int16))
+        CollectCalibration = CollectCalibration + ConvertDecToStr(CType(Form1.RpmDetection.Checked, Int16) And 1)
+        CollectCalibration = CollectCalibration + ConvertDecToStr(CType(Form1.RecallExup.Checked, Int16) And 1)
     End Function
 End Module
